@@ -3,7 +3,8 @@
 ''' far end of a pseudo-terminal pair (see README.md). It prints every command it receives on a line
 ''' of its own, with line feeds shown as \n and Chr(24) as \x18, and answers it with the command's
 ''' text and CR LF. It keeps the last setting received for each input of the modules LM1 to LM9
-''' ("LMxKLSM...") and answers "LMxK=" with the eight inputs' lines.
+''' ("LMxKLSM...") and answers "LMxK=" with the eight inputs' lines. Its first line says that it is
+''' ready.
 ''' Start: mono EZ3Sim.exe PORT
 ''' </summary>
 Module EZ3Sim
@@ -13,6 +14,7 @@ Module EZ3Sim
     Sub Main(args As String())
         Port = New SerialPort(args(0)) With {.ReadTimeout = 100}
         Port.Open()
+        Console.WriteLine("EZ3Sim bereit an " & args(0))
         ' What has come since the last command, with its line feeds.
         Dim Roh As String = ""
         Do
