@@ -17,8 +17,8 @@ Public Class Form5
         ' and 20 % gives 51 ("33"). No Maximum is set, so the control's default of 100 caps the
         ' result at FF.
         Dim HexStr As Int32 = Convert.ToDouble(HDProzent.Value) * 2.55
-        ' Hex adds no leading zero, so results below 16 come out as a single digit.
-        HDHex.Text = Hex(HexStr).ToString
+        ' X2 always gives two hex digits, so results below 16 keep a leading zero.
+        HDHex.Text = HexStr.ToString("X2")
     End Sub
 
     Private Sub SendHD_Click(sender As Object, e As EventArgs) Handles SendHD.Click
@@ -46,7 +46,7 @@ Public Class Form5
 
     Private Sub HNProzent_ValueChanged(sender As Object, e As EventArgs) Handles HNProzent.ValueChanged
         Dim HexStr As Int32 = Convert.ToDouble(HNProzent.Value) * 2.55
-        HNHex.Text = Hex(HexStr).ToString
+        HNHex.Text = HexStr.ToString("X2")
     End Sub
 
     Private Sub SendHN_Click(sender As Object, e As EventArgs) Handles SendHN.Click
@@ -92,9 +92,9 @@ Public Class Form5
     End Sub
 
     Private Sub HTProzent_ValueChanged(sender As Object, e As EventArgs) Handles HTProzent.ValueChanged
-        ' HTProzent allows 1 %, which gives 3 and the single-digit text "3".
+        ' HTProzent allows 1 %, which gives 3 and the text "03".
         Dim HexStr As Int32 = Convert.ToDouble(HTProzent.Value) * 2.55
-        HTHex.Text = Hex(HexStr).ToString
+        HTHex.Text = HexStr.ToString("X2")
     End Sub
 
     Private Sub SendHT_Click(sender As Object, e As EventArgs) Handles SendHT.Click
