@@ -1,10 +1,19 @@
 ''' <summary>
 ''' Main window: opens the serial port to the EZ3 central unit, sends the other windows' commands
-''' through SendCommand and opens those windows by access level.
+''' through SendCommand, hands the unit's answers on to them and opens them by access level.
 ''' </summary>
 Public Class Form1
+    ''' <summary>
+    ''' Received text whose line is not complete yet.
+    ''' </summary>
     Public Listtext As String = ""
+    ''' <summary>
+    ''' Everything received since a window last cleared it.
+    ''' </summary>
     Public Empfangstext As String = ""
+    ''' <summary>
+    ''' Which answer the lines are read as: "Expert" (login and logout) or "LM_Konfiguration".
+    ''' </summary>
     Public ListType As String = ""
     ''' <summary>
     ''' The password last confirmed with Enter in Form10.
@@ -52,6 +61,60 @@ Public Class Form1
             SysMonitor.Text = ex.Message
         End Try
         PortOeffnen.Text = If(mySerialPort.IsOpen, "Port schließen", "Port öffnen")
+        Empfang.Enabled = mySerialPort.IsOpen
+    End Sub
+
+    ''' <summary>
+    ''' Reads the open port: what came goes to the terminal, and each complete line to Antwort.
+    ''' </summary>
+    Private Sub Empfang_Tick(sender As Object, e As EventArgs) Handles Empfang.Tick
+        If mySerialPort.BytesToRead = 0 Then Exit Sub
+        Dim Neu As String = mySerialPort.ReadExisting()
+        Empfangstext &= Neu
+        Form2.Term.AppendText(Neu)
+        Dim Zeilen() As String = (Listtext & Neu).Split(ControlChars.Lf)
+        Listtext = Zeilen(Zeilen.Length - 1)
+        For i = 0 To Zeilen.Length - 2
+            Antwort(Zeilen(i).TrimEnd(ControlChars.Cr))
+        Next
+    End Sub
+
+    Private Sub Antwort(Zeile As String)
+        Select Case ListType
+            Case "Expert"
+                ' The unit answers the login "term" and the logout byte Chr(24) with their text.
+                If Zeile = "term" Then
+                    Form11.Form11_Status = "online"
+                    Form11.Form_Enable()
+                ElseIf Zeile = Chr(24) Then
+                    Form11.Form11_Status = "offline"
+                    Form11.Form_Disable()
+                End If
+            Case "LM_Konfiguration"
+                ' One line an input, as Speichern sends it after the module name and "K": "LSM",
+                ' input, actuator and function digit (list index + 1), target. E.g. "LSM112G05".
+                If Not Zeile Like "LSM[1-8]##*" Then Exit Sub
+                Dim Eingang As String = Zeile(3)
+                Dim Ziel As String = Zeile.Substring(6)
+                Dim Feld As Func(Of String, Control) = Function(Name) Konfigurator.Controls.Find(Name & Eingang, True)(0)
+                CType(Feld("Aktor"), ComboBox).SelectedIndex = Val(Zeile(4)) - 1
+                CType(Feld("Funktion"), ComboBox).SelectedIndex = Val(Zeile(5)) - 1
+                If Ziel = "ALL" Then
+                    CType(Feld("RB_ALL"), RadioButton).Checked = True
+                ElseIf Ziel.StartsWith("G") Then
+                    CType(Feld("RB_Gruppe"), RadioButton).Checked = True
+                    CType(Feld("Gruppe"), NumericUpDown).Value = Val(Ziel.Substring(1))
+                Else
+                    CType(Feld("RB_Adresse"), RadioButton).Checked = True
+                    CType(Feld("Adresse"), NumericUpDown).Value = Val(Ziel)
+                End If
+                Form4.Show()
+                Form4.Fortschritt.Value = 125 * Val(Eingang)
+                If Eingang = "8" Then
+                    Form4.Close()
+                    SysMonitor.Text = "LSM-Konfiguration empfangen"
+                End If
+        End Select
     End Sub
 
     Private Sub PassEingabe_Click(sender As Object, e As EventArgs) Handles PassEingabe.Click

@@ -13,8 +13,8 @@ Public Class Form11
     Dim Adr_Info As Integer = 0
     Dim Grp_Info As Integer = 0
     ''' <summary>
-    ''' Button5 sends the logout byte only while this is "online"; in this class it is only ever set
-    ''' to "offline".
+    ''' Button5 sends the logout byte only while this is "online". Form1 sets "online" when the unit
+    ''' answers the login and "offline" when it answers the logout.
     ''' </summary>
     Public Form11_Status As String = ""
 

@@ -1,0 +1,25 @@
+<Collection("Geraet")>
+Public Class Form11Tests
+    <Fact>
+    Sub Expertenmenue_LoginBefehleLogout()
+        Verbinden()
+        Anmelden("Expert")
+        Fenster.Forms.Form1.Expertenmenue.PerformClick()
+        With Fenster.Forms.Form11
+            .EB_LogIn.PerformClick()
+            Geraet.Warte(Function() .GroupBox1.Enabled And .GroupBox2.Enabled, "Login")
+            .Adresse.Checked = True
+            .Adressfeld.Value = 7
+            .R00.PerformClick()
+            .Gruppe.Checked = True
+            .Adressfeld.Value = 5
+            .R00.PerformClick()
+            .ALL.Checked = True
+            .R00.PerformClick()
+            .EB_LogOut.PerformClick()
+            Geraet.Warte(Function() Not .GroupBox1.Enabled And Not .GroupBox2.Enabled, "Logout")
+            .Button5.PerformClick()
+        End With
+        Geraet.Erwarte("term\n", "\n007R00", "\nG05R00", "\nALLR00", "\x18")
+    End Sub
+End Class

@@ -1,0 +1,20 @@
+<Collection("Geraet")>
+Public Class Form2Tests
+    <Fact>
+    Sub Terminal_SendetZeileUndZeigtAntwort()
+        Verbinden()
+        Fenster.Forms.Form1.Terminal.PerformClick()
+        With Fenster.Forms.Form2
+            .SendTrigger.Text = "Send with Ret"
+            .CrDef.Text = "Ret = LF"
+            .Clear_RxD.PerformClick()
+            For Each Zeichen In "ab" & vbCr
+                Taste(.Term, "OnKeyPress", New KeyPressEventArgs(Zeichen))
+            Next
+            Geraet.Erwarte("ab\n")
+            Geraet.Warte(Function() .Term.Text.Contains("ab"), "Antwort im Terminal")
+            .Clear_RxD.PerformClick()
+            Assert.Equal("", .Term.Text)
+        End With
+    End Sub
+End Class
