@@ -22,4 +22,17 @@ Public Class Form11Tests
         End With
         Geraet.Erwarte("term\n", "\n007R00", "\nG05R00", "\nALLR00", "\x18")
     End Sub
+
+    <Fact>
+    Sub Beenden_MeldetNachLoginAb()
+        Verbinden()
+        Anmelden("Expert")
+        Fenster.Forms.Form1.Expertenmenue.PerformClick()
+        With Fenster.Forms.Form11
+            .EB_LogIn.PerformClick()
+            Geraet.Warte(Function() .GroupBox1.Enabled, "Login")
+            .Button5.PerformClick()
+        End With
+        Geraet.Erwarte("term\n", "\x18")
+    End Sub
 End Class

@@ -17,4 +17,18 @@ Public Class Form2Tests
             Assert.Equal("", .Term.Text)
         End With
     End Sub
+
+    <Fact>
+    Sub Terminal_SendetSofortMitCrLf()
+        Verbinden()
+        Fenster.Forms.Form1.Terminal.PerformClick()
+        With Fenster.Forms.Form2
+            .SendTrigger.Text = "Send immed."
+            .CrDef.Text = "Ret = CRLF"
+            For Each Zeichen In "x" & vbCr
+                Taste(.Term, "OnKeyPress", New KeyPressEventArgs(Zeichen))
+            Next
+        End With
+        Geraet.Erwarte("x\r\n")
+    End Sub
 End Class
