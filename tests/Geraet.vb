@@ -1,6 +1,6 @@
 ''' <summary>
-''' Starts the device stand-in (socat's pseudo-terminal pair and stubs/EZ3Sim) once for all tests,
-''' and drives the program's own default windows as a user does.
+''' Starts the device stand-in (socat's pseudo-terminal pair and stubs/EZ3Sim) once for all tests
+''' and keeps what it prints: one line for each command it received.
 ''' </summary>
 Public Class Geraet
     Implements IDisposable
