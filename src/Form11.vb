@@ -84,6 +84,8 @@ Public Class Form11
         GAdr.Enabled = True
         Grp.Enabled = True
         R01.Enabled = False
+        R02.Enabled = True
+        R03.Enabled = True
         RLE.Enabled = False
     End Sub
 
@@ -223,11 +225,11 @@ Public Class Form11
     Private Sub TAus_Click(sender As Object, e As EventArgs) Handles TAus.Click
         Adr_Info = Convert.ToInt32(Adressfeld.Value)
         If Adresse.Checked Then
-            Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "p00")
+            Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "t00")
         ElseIf Gruppe.Checked Then
-            Form1.SendCommand(vbLf & "G" & Adr_Info.ToString("D2") & "p00")
+            Form1.SendCommand(vbLf & "G" & Adr_Info.ToString("D2") & "t00")
         Else
-            Form1.SendCommand(vbLf & "ALLp00")
+            Form1.SendCommand(vbLf & "ALLt00")
         End If
     End Sub
 

@@ -11,16 +11,18 @@ Public Class Form11Tests
             .Adresse.Checked = True
             .Adressfeld.Value = 7
             .R00.PerformClick()
+            .TAus.PerformClick()
             .Gruppe.Checked = True
             .Adressfeld.Value = 5
             .R00.PerformClick()
             .ALL.Checked = True
             .R00.PerformClick()
+            .R02.PerformClick()
             .EB_LogOut.PerformClick()
             Geraet.Warte(Function() Not .GroupBox1.Enabled And Not .GroupBox2.Enabled, "Logout")
             .Button5.PerformClick()
         End With
-        Geraet.Erwarte("term\n", "\n007R00", "\nG05R00", "\nALLR00", "\x18")
+        Geraet.Erwarte("term\n", "\n007R00", "\n007t00", "\nG05R00", "\nALLR00", "\nALLR02", "\x18")
     End Sub
 
     <Fact>
