@@ -43,14 +43,14 @@ Partial Class Form11
         Me.DL = New System.Windows.Forms.Button()
         Me.TAus = New System.Windows.Forms.Button()
         Me.TEin = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
+        Me.SonderAus = New System.Windows.Forms.Button()
+        Me.BlinkenTL = New System.Windows.Forms.Button()
+        Me.BlinkenNL = New System.Windows.Forms.Button()
+        Me.BlinkenDL = New System.Windows.Forms.Button()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.TL = New System.Windows.Forms.Button()
         Me.RLE = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Beenden = New System.Windows.Forms.Button()
         Me.Aus = New System.Windows.Forms.Button()
         Me.Ein = New System.Windows.Forms.Button()
         CType(Me.Adressfeld, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -255,41 +255,41 @@ Partial Class Form11
         Me.TEin.Text = "BDT EIN"
         Me.TEin.UseVisualStyleBackColor = True
         '
-        'Button1
+        'SonderAus
         '
-        Me.Button1.Location = New System.Drawing.Point(112, 214)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(103, 23)
-        Me.Button1.TabIndex = 25
-        Me.Button1.Text = "Sonder AUS"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.SonderAus.Location = New System.Drawing.Point(112, 214)
+        Me.SonderAus.Name = "SonderAus"
+        Me.SonderAus.Size = New System.Drawing.Size(103, 23)
+        Me.SonderAus.TabIndex = 25
+        Me.SonderAus.Text = "Sonder AUS"
+        Me.SonderAus.UseVisualStyleBackColor = True
         '
-        'Button2
+        'BlinkenTL
         '
-        Me.Button2.Location = New System.Drawing.Point(3, 214)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(103, 23)
-        Me.Button2.TabIndex = 24
-        Me.Button2.Text = "Sond. Blinken TL"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.BlinkenTL.Location = New System.Drawing.Point(3, 214)
+        Me.BlinkenTL.Name = "BlinkenTL"
+        Me.BlinkenTL.Size = New System.Drawing.Size(103, 23)
+        Me.BlinkenTL.TabIndex = 24
+        Me.BlinkenTL.Text = "Sond. Blinken TL"
+        Me.BlinkenTL.UseVisualStyleBackColor = True
         '
-        'Button3
+        'BlinkenNL
         '
-        Me.Button3.Location = New System.Drawing.Point(112, 97)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(103, 23)
-        Me.Button3.TabIndex = 23
-        Me.Button3.Text = "Sond. Blinken NL"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.BlinkenNL.Location = New System.Drawing.Point(112, 97)
+        Me.BlinkenNL.Name = "BlinkenNL"
+        Me.BlinkenNL.Size = New System.Drawing.Size(103, 23)
+        Me.BlinkenNL.TabIndex = 23
+        Me.BlinkenNL.Text = "Sond. Blinken NL"
+        Me.BlinkenNL.UseVisualStyleBackColor = True
         '
-        'Button4
+        'BlinkenDL
         '
-        Me.Button4.Location = New System.Drawing.Point(3, 97)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(103, 23)
-        Me.Button4.TabIndex = 22
-        Me.Button4.Text = "Sond. Blinken DL"
-        Me.Button4.UseVisualStyleBackColor = True
+        Me.BlinkenDL.Location = New System.Drawing.Point(3, 97)
+        Me.BlinkenDL.Name = "BlinkenDL"
+        Me.BlinkenDL.Size = New System.Drawing.Size(103, 23)
+        Me.BlinkenDL.TabIndex = 22
+        Me.BlinkenDL.Text = "Sond. Blinken DL"
+        Me.BlinkenDL.UseVisualStyleBackColor = True
         '
         'GroupBox2
         '
@@ -297,13 +297,13 @@ Partial Class Form11
         Me.GroupBox2.Controls.Add(Me.Ein)
         Me.GroupBox2.Controls.Add(Me.TL)
         Me.GroupBox2.Controls.Add(Me.Status)
-        Me.GroupBox2.Controls.Add(Me.Button1)
+        Me.GroupBox2.Controls.Add(Me.SonderAus)
         Me.GroupBox2.Controls.Add(Me.PEin)
-        Me.GroupBox2.Controls.Add(Me.Button2)
+        Me.GroupBox2.Controls.Add(Me.BlinkenTL)
         Me.GroupBox2.Controls.Add(Me.PAus)
-        Me.GroupBox2.Controls.Add(Me.Button3)
+        Me.GroupBox2.Controls.Add(Me.BlinkenNL)
         Me.GroupBox2.Controls.Add(Me.R02)
-        Me.GroupBox2.Controls.Add(Me.Button4)
+        Me.GroupBox2.Controls.Add(Me.BlinkenDL)
         Me.GroupBox2.Controls.Add(Me.R00)
         Me.GroupBox2.Controls.Add(Me.TAus)
         Me.GroupBox2.Controls.Add(Me.TEin)
@@ -339,14 +339,14 @@ Partial Class Form11
         Me.RLE.UseVisualStyleBackColor = True
         Me.RLE.Visible = False
         '
-        'Button5
+        'Beenden
         '
-        Me.Button5.Location = New System.Drawing.Point(12, 364)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(75, 23)
-        Me.Button5.TabIndex = 28
-        Me.Button5.Text = "Beenden"
-        Me.Button5.UseVisualStyleBackColor = True
+        Me.Beenden.Location = New System.Drawing.Point(12, 364)
+        Me.Beenden.Name = "Beenden"
+        Me.Beenden.Size = New System.Drawing.Size(75, 23)
+        Me.Beenden.TabIndex = 28
+        Me.Beenden.Text = "Beenden"
+        Me.Beenden.UseVisualStyleBackColor = True
         '
         'Aus
         '
@@ -373,7 +373,7 @@ Partial Class Form11
         Me.ClientSize = New System.Drawing.Size(326, 401)
         Me.ControlBox = False
         Me.Controls.Add(Me.RLE)
-        Me.Controls.Add(Me.Button5)
+        Me.Controls.Add(Me.Beenden)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.EB_LogOut)
         Me.Controls.Add(Me.EB_LogIn)
@@ -410,12 +410,12 @@ Partial Class Form11
     Friend WithEvents DL As System.Windows.Forms.Button
     Friend WithEvents TAus As System.Windows.Forms.Button
     Friend WithEvents TEin As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents SonderAus As System.Windows.Forms.Button
+    Friend WithEvents BlinkenTL As System.Windows.Forms.Button
+    Friend WithEvents BlinkenNL As System.Windows.Forms.Button
+    Friend WithEvents BlinkenDL As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Beenden As System.Windows.Forms.Button
     Friend WithEvents TL As System.Windows.Forms.Button
     Friend WithEvents RLE As System.Windows.Forms.Button
     Friend WithEvents Aus As System.Windows.Forms.Button

@@ -13,7 +13,7 @@ Public Class Form11
     Dim Adr_Info As Integer = 0
     Dim Grp_Info As Integer = 0
     ''' <summary>
-    ''' Button5 sends the logout byte only while this is "online". Form1 sets "online" when the unit
+    ''' Beenden sends the logout byte only while this is "online". Form1 sets "online" when the unit
     ''' answers the login and "offline" when it answers the logout.
     ''' </summary>
     Public Form11_Status As String = ""
@@ -41,7 +41,7 @@ Public Class Form11
         Form1.Empfangstext = ""
 
         Form1.ListType = "Expert"
-        ' Chr(24) is the logout byte, also sent by Button5 when the window closes while still
+        ' Chr(24) is the logout byte, also sent by Beenden when the window closes while still
         ' online.
         Form1.SendCommand(Chr(24))
     End Sub
@@ -95,7 +95,7 @@ Public Class Form11
         Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "S00")
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+    Private Sub Beenden_Click(sender As Object, e As EventArgs) Handles Beenden.Click
         ' Marking the window offline afterwards keeps a later close from sending the logout byte
         ' again.
         If Form11_Status = "online" Then   'Wenn noch online
@@ -233,7 +233,7 @@ Public Class Form11
         End If
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub BlinkenDL_Click(sender As Object, e As EventArgs) Handles BlinkenDL.Click
         Adr_Info = Convert.ToInt32(Adressfeld.Value)
 
         If Adresse.Checked Then
@@ -244,7 +244,7 @@ Public Class Form11
             Form1.SendCommand(vbLf & "ALLD03")
         End If
     End Sub
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub BlinkenNL_Click(sender As Object, e As EventArgs) Handles BlinkenNL.Click
         Adr_Info = Convert.ToInt32(Adressfeld.Value)
         If Adresse.Checked Then
             Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "D02")
@@ -254,7 +254,7 @@ Public Class Form11
             Form1.SendCommand(vbLf & "ALLD02")
         End If
     End Sub
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub BlinkenTL_Click(sender As Object, e As EventArgs) Handles BlinkenTL.Click
         Adr_Info = Convert.ToInt32(Adressfeld.Value)
         If Adresse.Checked Then
             Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "D04")
@@ -264,7 +264,7 @@ Public Class Form11
             Form1.SendCommand(vbLf & "ALLD04")
         End If
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub SonderAus_Click(sender As Object, e As EventArgs) Handles SonderAus.Click
         Adr_Info = Convert.ToInt32(Adressfeld.Value)
         If Adresse.Checked Then
             Form1.SendCommand(vbLf & Adr_Info.ToString("D3") & "D00")

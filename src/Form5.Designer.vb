@@ -43,7 +43,7 @@ Partial Class Form5
         Me.HD_All = New System.Windows.Forms.RadioButton()
         Me.HD_Adr = New System.Windows.Forms.RadioButton()
         Me.HDAdr = New System.Windows.Forms.NumericUpDown()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Beenden = New System.Windows.Forms.Button()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.BLEin = New System.Windows.Forms.Button()
         Me.DLEin = New System.Windows.Forms.Button()
@@ -314,16 +314,16 @@ Partial Class Form5
         Me.HDAdr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.HDAdr.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
-        'Button1
+        'Beenden
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(962, 429)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(6, 6, 6, 6)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(130, 44)
-        Me.Button1.TabIndex = 21
-        Me.Button1.Text = "Exit"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Beenden.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Beenden.Location = New System.Drawing.Point(962, 429)
+        Me.Beenden.Margin = New System.Windows.Forms.Padding(6, 6, 6, 6)
+        Me.Beenden.Name = "Beenden"
+        Me.Beenden.Size = New System.Drawing.Size(130, 44)
+        Me.Beenden.TabIndex = 21
+        Me.Beenden.Text = "Exit"
+        Me.Beenden.UseVisualStyleBackColor = True
         '
         'GroupBox1
         '
@@ -488,7 +488,7 @@ Partial Class Form5
         Me.ClientSize = New System.Drawing.Size(1138, 515)
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Beenden)
         Me.Controls.Add(Me.GroupBox18)
         Me.Controls.Add(Me.GroupBox17)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -530,7 +530,7 @@ Partial Class Form5
     Friend WithEvents HD_All As RadioButton
     Friend WithEvents HD_Adr As RadioButton
     Friend WithEvents HDAdr As NumericUpDown
-    Friend WithEvents Button1 As Button
+    Friend WithEvents Beenden As Button
     Friend WithEvents GroupBox1 As GroupBox
     Friend WithEvents SaveHT As Button
     Friend WithEvents SendHT As Button

@@ -75,7 +75,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Beenden_Click(sender As Object, e As EventArgs) Handles Beenden.Click
         ' Chr(24) is sent before the form closes.
         Form1.SendCommand(Chr(24))
         Me.Close()

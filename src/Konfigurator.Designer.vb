@@ -31,7 +31,7 @@ Partial Class Konfigurator
         Me.Aktor1 = New System.Windows.Forms.ComboBox()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.LSM_Beenden = New System.Windows.Forms.Button()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
         Me.Label9 = New System.Windows.Forms.Label()
         Me.RB_ALL8 = New System.Windows.Forms.RadioButton()
@@ -112,7 +112,7 @@ Partial Class Konfigurator
         Me.Funktion1 = New System.Windows.Forms.ComboBox()
         Me.Adresse1 = New System.Windows.Forms.NumericUpDown()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.SVC_Beenden = New System.Windows.Forms.Button()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.SVC_Adresse = New System.Windows.Forms.NumericUpDown()
         Me.SVC_Teach = New System.Windows.Forms.Button()
@@ -239,7 +239,7 @@ Partial Class Konfigurator
         'TabPage1
         '
         Me.TabPage1.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.TabPage1.Controls.Add(Me.Button2)
+        Me.TabPage1.Controls.Add(Me.LSM_Beenden)
         Me.TabPage1.Controls.Add(Me.GroupBox8)
         Me.TabPage1.Controls.Add(Me.GroupBox7)
         Me.TabPage1.Controls.Add(Me.GroupBox6)
@@ -259,15 +259,15 @@ Partial Class Konfigurator
         Me.TabPage1.TabIndex = 0
         Me.TabPage1.Text = "LSM"
         '
-        'Button2
+        'LSM_Beenden
         '
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(476, 457)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(65, 23)
-        Me.Button2.TabIndex = 19
-        Me.Button2.Text = "Exit"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.LSM_Beenden.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LSM_Beenden.Location = New System.Drawing.Point(476, 457)
+        Me.LSM_Beenden.Name = "LSM_Beenden"
+        Me.LSM_Beenden.Size = New System.Drawing.Size(65, 23)
+        Me.LSM_Beenden.TabIndex = 19
+        Me.LSM_Beenden.Text = "Exit"
+        Me.LSM_Beenden.UseVisualStyleBackColor = True
         '
         'GroupBox8
         '
@@ -1212,7 +1212,7 @@ Partial Class Konfigurator
         'TabPage2
         '
         Me.TabPage2.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.TabPage2.Controls.Add(Me.Button1)
+        Me.TabPage2.Controls.Add(Me.SVC_Beenden)
         Me.TabPage2.Controls.Add(Me.Label11)
         Me.TabPage2.Controls.Add(Me.SVC_Adresse)
         Me.TabPage2.Controls.Add(Me.SVC_Teach)
@@ -1234,15 +1234,15 @@ Partial Class Konfigurator
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "SV-Controller"
         '
-        'Button1
+        'SVC_Beenden
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(476, 461)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(65, 23)
-        Me.Button1.TabIndex = 20
-        Me.Button1.Text = "Exit"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.SVC_Beenden.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SVC_Beenden.Location = New System.Drawing.Point(476, 461)
+        Me.SVC_Beenden.Name = "SVC_Beenden"
+        Me.SVC_Beenden.Size = New System.Drawing.Size(65, 23)
+        Me.SVC_Beenden.TabIndex = 20
+        Me.SVC_Beenden.Text = "Exit"
+        Me.SVC_Beenden.UseVisualStyleBackColor = True
         '
         'Label11
         '
@@ -1654,6 +1654,6 @@ Partial Class Konfigurator
     Friend WithEvents EST1 As ComboBox
     Friend WithEvents Label11 As Label
     Friend WithEvents SVC_Adresse As NumericUpDown
-    Friend WithEvents Button2 As Button
-    Friend WithEvents Button1 As Button
+    Friend WithEvents LSM_Beenden As Button
+    Friend WithEvents SVC_Beenden As Button
 End Class

@@ -359,16 +359,16 @@ Public Class Konfigurator
     End Sub
 
     ''' <summary>
-    ''' The form has its control box turned off, so this button and Button1 are its own way to
+    ''' The form has its control box turned off, so this button and SVC_Beenden are its own way to
     ''' close. Both do the same thing.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub LSM_Beenden_Click(sender As Object, e As EventArgs) Handles LSM_Beenden.Click
         ' Chr(24) is the ASCII CAN control character. It is sent before the window closes.
         Form1.SendCommand(Chr(24))
         Close()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub SVC_Beenden_Click(sender As Object, e As EventArgs) Handles SVC_Beenden.Click
         Form1.SendCommand(Chr(24))
         Close()
     End Sub

@@ -20,7 +20,7 @@ Public Class Form11Tests
             .R02.PerformClick()
             .EB_LogOut.PerformClick()
             Geraet.Warte(Function() Not .GroupBox1.Enabled And Not .GroupBox2.Enabled, "Logout")
-            .Button5.PerformClick()
+            .Beenden.PerformClick()
         End With
         Geraet.Erwarte("term\n", "\n007R00", "\n007t00", "\nG05R00", "\nALLR00", "\nALLR02", "\x18")
     End Sub
@@ -33,7 +33,7 @@ Public Class Form11Tests
         With Fenster.Forms.Form11
             .EB_LogIn.PerformClick()
             Geraet.Warte(Function() .GroupBox1.Enabled, "Login")
-            .Button5.PerformClick()
+            .Beenden.PerformClick()
         End With
         Geraet.Erwarte("term\n", "\x18")
     End Sub

@@ -16,7 +16,7 @@ Public Class Form5Tests
         Fenster5.HD_Adr.Checked = True
         Fenster5.HDAdr.Value = 7
         Fenster5.SaveHD.PerformClick()
-        Fenster5.Button1.PerformClick()
+        Fenster5.Beenden.PerformClick()
         Geraet.Erwarte("\nALLH7F", "\n007R02", "\x18")
     End Sub
 

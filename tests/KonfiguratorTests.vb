@@ -16,7 +16,7 @@ Public Class KonfiguratorTests
             Geraet.Erwarte("\n007f11", "\n007f22", "\n007f33", "\n007f40", "\n007f51", "\n007f62", "\n007f73", "\n007f80", "\n007Y12")
             .SVC_Teach.PerformClick()
             Geraet.Erwarte("\n007PTE")
-            .Button1.PerformClick()
+            .SVC_Beenden.PerformClick()
             Geraet.Erwarte("\x18")
         End With
     End Sub
@@ -35,7 +35,7 @@ Public Class KonfiguratorTests
             .RB_ALL2.Checked = True
             .Gruppe3.Value = 7
             .SetConfig.PerformClick()
-            .Button2.PerformClick()
+            .LSM_Beenden.PerformClick()
         End With
         Geraet.Erwarte("\nLM3KLSM131042", "\nLM3KLSM215ALL", "\nLM3KLSM311G07", "\nLM3KLSM411G01",
                        "\nLM3KLSM511G01", "\nLM3KLSM611G01", "\nLM3KLSM711G01", "\nLM3KLSM811G01", "\x18")
