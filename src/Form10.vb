@@ -4,7 +4,7 @@ Public Class Form10
     ''' </summary>
     Private ReadOnly Salz As Byte() = Convert.FromBase64String("0y6H9TWmvb/EI5wFAbzSnQ==")
 
-    Private Sub Form10_KeyDown(sender As Object, e As KeyEventArgs) Handles Passwort.KeyDown
+    Private Sub Passwort_KeyDown(sender As Object, e As KeyEventArgs) Handles Passwort.KeyDown
         Select Case e.KeyData
             Case Keys.Enter
                 Form1.PassLevel = Passwort.Text

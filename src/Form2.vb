@@ -82,7 +82,7 @@ Public Class Form2
         Term.Font = FontRxD.Font
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles TermFont.Click
+    Private Sub TermFont_Click(sender As Object, e As EventArgs) Handles TermFont.Click
         FontRxD.ShowColor = True
         FontRxD.Font = Term.Font
         FontRxD.Color = Term.ForeColor
