@@ -21,10 +21,8 @@ Public Class Form2
         Select Case SendTrigger.Text
             Case "Send with Ret"
                 SendFlag = False
-                Exit Select
             Case "Send immed."
                 SendFlag = True
-                Exit Select
         End Select
 
     End Sub
@@ -60,10 +58,8 @@ Public Class Form2
                 Select Case CrDef.Text
                     Case "Ret = CRLF"
                         Form1.mySerialPort.Write(Replace(e.KeyChar, vbCr, vbCrLf))
-                        Exit Select
                     Case "Ret = LF"
                         Form1.mySerialPort.Write(Replace(e.KeyChar, vbCr, vbLf))
-                        Exit Select
                     Case Else
                         Form1.mySerialPort.Write(e.KeyChar)
                 End Select
