@@ -16,9 +16,9 @@ Public Class Form5
         ' Assigning the Double to Int32 rounds rather than truncates, so 100 % gives 255 ("FF")
         ' and 20 % gives 51 ("33"). No Maximum is set, so the control's default of 100 caps the
         ' result at FF.
-        Dim HexStr As Int32 = Convert.ToDouble(HDProzent.Value) * 2.55
+        Dim Helligkeit As Int32 = HDProzent.Value * 2.55
         ' X2 always gives two hex digits, so results below 16 keep a leading zero.
-        HDHex.Text = HexStr.ToString("X2")
+        HDHex.Text = Helligkeit.ToString("X2")
     End Sub
 
     Private Sub SendHD_Click(sender As Object, e As EventArgs) Handles SendHD.Click
@@ -45,8 +45,8 @@ Public Class Form5
 
 
     Private Sub HNProzent_ValueChanged(sender As Object, e As EventArgs) Handles HNProzent.ValueChanged
-        Dim HexStr As Int32 = Convert.ToDouble(HNProzent.Value) * 2.55
-        HNHex.Text = HexStr.ToString("X2")
+        Dim Helligkeit As Int32 = HNProzent.Value * 2.55
+        HNHex.Text = Helligkeit.ToString("X2")
     End Sub
 
     Private Sub SendHN_Click(sender As Object, e As EventArgs) Handles SendHN.Click
@@ -93,8 +93,8 @@ Public Class Form5
 
     Private Sub HTProzent_ValueChanged(sender As Object, e As EventArgs) Handles HTProzent.ValueChanged
         ' HTProzent allows 1 %, which gives 3 and the text "03".
-        Dim HexStr As Int32 = Convert.ToDouble(HTProzent.Value) * 2.55
-        HTHex.Text = HexStr.ToString("X2")
+        Dim Helligkeit As Int32 = HTProzent.Value * 2.55
+        HTHex.Text = Helligkeit.ToString("X2")
     End Sub
 
     Private Sub SendHT_Click(sender As Object, e As EventArgs) Handles SendHT.Click
